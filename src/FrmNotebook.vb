@@ -43,31 +43,31 @@ Public Class FrmNotebook
 #End Region
 
 #Region "Notebook File Section"
-    Private Sub saveNotebook(ByVal work As String)
+    Private Sub saveNotebook(ByVal fileName As String)
         If Not My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\notes\") Then
             My.Computer.FileSystem.CreateDirectory(Application.StartupPath & "\notes\")
         End If
-        My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\notes\" & work, txtNotebook.Text, False)
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\notes\" & fileName, txtNotebook.Text, False)
     End Sub
 
     ''' <summary>
     ''' Returns an empty string when the file is missing or cannot be read.
     ''' </summary>
-    Public Function readNotebook(ByVal work As String)
+    Public Function readNotebook(ByVal fileName As String)
         Dim r As Object = ""
         Try
-            If notebookExists(work) Then
-                r = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\notes\" & work)
+            If notebookExists(fileName) Then
+                r = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\notes\" & fileName)
             End If
         Catch ex As Exception
         End Try
         Return r
     End Function
 
-    Public Function notebookExists(ByVal work As String) As Boolean
+    Public Function notebookExists(ByVal fileName As String) As Boolean
         Dim r As Boolean = False
         Try
-            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\notes\" & work) Then
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\notes\" & fileName) Then
                 r = True
             End If
         Catch ex As Exception
