@@ -30,7 +30,7 @@ Public Class FrmNotebookTests
     End Sub
 #End Region
 
-#Region "Jobs"
+#Region "Start, Open, Switch and Save"
     <Fact>
     Public Sub startSelectsTheNamedWorkAfterGeneralAndLeavesOutEntriesWithAColon()
         Dim works = Global.Shakespeare.My.Settings.WorksCollection
@@ -86,7 +86,7 @@ Public Class FrmNotebookTests
     End Sub
 #End Region
 
-#Region "Rules"
+#Region "Notebook File Section"
     <Fact>
     Public Sub readNotebookGivesEmptyForAMissingFile()
         Using frm As New FrmNotebook("")
